@@ -1,0 +1,4 @@
+' Adds no code of its own to the wait window form.
+Public Class waitWindow
+
+End Class
