@@ -67,6 +67,9 @@ End Class
 ''' <remarks></remarks>
 Public Class RSAResult
     Dim _result As Byte()
+    Public Sub New(ByVal result As Byte())
+        _result = result
+    End Sub
     Public ReadOnly Property AsBytes() As Byte()
         Get
             Return _result

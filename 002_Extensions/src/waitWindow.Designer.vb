@@ -6,4 +6,13 @@ Partial Class waitWindow
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents MessageBox As TextBox
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.MessageBox = New TextBox() With {.Name = "MessageBox", .Dock = DockStyle.Fill, .Multiline = True, .ReadOnly = True}
+        Me.Controls.Add(Me.MessageBox)
+        Me.ClientSize = New Size(320, 80)
+        Me.Name = "waitWindow"
+        Me.Text = "waitWindow"
+    End Sub
 End Class

@@ -63,7 +63,7 @@ Public Class StructuralDesignForm
     Dim _momentStep As Double
     Dim _isCircular As Boolean
 
-    Dim _figure As Extensions.figure
+    Dim _figure As Extensions.wGraph
 
 #End Region
 #Region "Variabili Globali"
@@ -118,4 +118,16 @@ Public Class StructuralDesignForm
     Dim _textValue2 As String
     Dim _value16 As Double
     Dim _flag4 As Boolean
+
+    Private Sub TableConn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TableConn.Click
+        ConnectionResultsForm.Show()
+    End Sub
+
+    Private Sub ShowDomains_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ShowDomains.Click
+        InteractionDiagramsForm.Show()
+    End Sub
+
+    Private Sub DiagrButt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DiagrButt.Click
+        MomentShearPlotsForm.Show()
+    End Sub
 End Class

@@ -8,6 +8,10 @@ Namespace SpannedDataGridView
 Public NotInheritable Class DataGridViewImageColumnEx
     Inherits DataGridViewColumn
 
+    Public Sub New()
+        MyBase.New(New DataGridViewImageCellEx())
+    End Sub
+
     ''' <summary>
     ''' Filled on first read of defaultImage and kept for the process.
     ''' </summary>
