@@ -33,7 +33,7 @@ Namespace My
         ' Save happens only when the project's save-on-exit option is on; otherwise changes made
         ' during the session are lost at shutdown.
         If My.Application.SaveMySettingsOnExit Then
-            Global.AppSettings.UserSettings.Save()
+            Global.qualafen.AppSettings.UserSettings.Save()
         End If
     End Sub
 #End If
