@@ -37,20 +37,20 @@ Public Class DataGridViewImageCellEx : Inherits DataGridViewImageCell : Implemen
     ''' Explicit interface implementation, so code holding only an ISpannedCell reads spans from
     ''' either spanning cell type.
     ''' </summary>
-    Private ReadOnly Property ColumnSpanInternal As Integer Implements ISpannedCell.ColumnSpan2
+    Private ReadOnly Property ColumnSpanInternal As Integer Implements ISpannedCell.ColumnSpan
         Get
             Return m_columnSpan
         End Get
     End Property
 
-    Private ReadOnly Property RowSpanInternal As Integer Implements ISpannedCell.RowSpan2
+    Private ReadOnly Property RowSpanInternal As Integer Implements ISpannedCell.RowSpan
         Get
             Return m_rowSpan
         End Get
     End Property
     
     ''' <remarks>May be Nothing.</remarks>
-    Private ReadOnly Property OwnerCellInternal As DataGridViewCell Implements ISpannedCell.OwnerCell2
+    Private ReadOnly Property OwnerCellInternal As DataGridViewCell Implements ISpannedCell.OwnerCell
         Get
             Return m_ownerCell
         End Get
