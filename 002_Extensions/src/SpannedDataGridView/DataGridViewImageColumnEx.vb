@@ -25,24 +25,24 @@ Public NotInheritable Class DataGridViewImageColumnEx
             If (m_defaultImage Is Nothing) Then
                 ' Converts the shared default icon into a bitmap once. Later reads return this
                 ' cached bitmap.
-                m_defaultImage = Bitmap.FromHicon(defaultValuesAreIcons.Handle)
+                m_defaultImage = Bitmap.FromHicon(defaultIcon.Handle)
             End If
             Return m_defaultImage
         End Get
     End Property
 
-    Shared m_defaultValuesAreIcons As Icon
+    Shared m_defaultIcon As Icon
 
     ''' <summary>
     ''' The default icon used for new cells.
     ''' </summary>
-    Private Shared ReadOnly Property defaultValuesAreIcons As Icon
+    Private Shared ReadOnly Property defaultIcon As Icon
         Get
-            If (m_defaultValuesAreIcons Is Nothing) Then
+            If (m_defaultIcon Is Nothing) Then
                 ' Defaults to the system application icon.
-                m_defaultValuesAreIcons = SystemIcons.Application
+                m_defaultIcon = SystemIcons.Application
             End If
-            Return m_defaultValuesAreIcons
+            Return m_defaultIcon
         End Get
     End Property
 
