@@ -98,8 +98,7 @@ Friend Module LocalizedText
             If Object.ReferenceEquals(resourceMan, Nothing) Then
                 ' The base name must match the embedded resource name in this assembly, or lookups
                 ' fail with MissingManifestResourceException when a string is requested.
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("qualafen.Res", GetType(LocalizedText).Assembly)
-                resourceMan = temp
+                resourceMan = New Global.System.Resources.ResourceManager("qualafen.Res", GetType(LocalizedText).Assembly)
             End If
             Return resourceMan
         End Get
